@@ -1,0 +1,100 @@
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports Newtonsoft.Json.Linq
+
+
+Public Class frmMain
+    Public printer As String
+    Public copies As Integer
+
+    Private Function RunMe() As Boolean
+        Dim req As System.Net.WebRequest = System.Net.WebRequest.Create("http://www.printjobs.example/PRINT/print.php?user_name=YOUR_USER_NAME&user_password=YOUR_PASSWORD&printer=" & My.Settings.Printer)
+        req.Method = "POST"
+        Dim postData As String = "user_name=YOUR_USER_NAME&password=YOUR_PASSWORD"
+
+        ' Create a byte array of the data we want to send
+        Dim byteData As Byte() = UTF8Encoding.UTF8.GetBytes(postData)
+
+        ' Jam it up in the Parameter
+        req.ContentType = "application/x-www-form-urlencoded"
+        req.ContentLength = byteData.Length
+
+        ' Stick it in the stream
+        Try
+            ' Add the data to the request stream
+            Dim postStream As Stream = req.GetRequestStream()
+            postStream.Write(byteData, 0, byteData.Length)
+            postStream.Close()
+
+            ' Makes call to internet
+            Dim resp As WebResponse = req.GetResponse()
+            Console.WriteLine((CType(resp, HttpWebResponse)).StatusDescription)
+            postStream = resp.GetResponseStream()
+
+            Dim reader As New StreamReader(postStream)
+
+            Dim strData As String = reader.ReadToEnd()
+
+            Dim obj As Object
+
+            Dim foo As New myPrinter
+            Dim x As New System.Windows.Forms.PrintDialog
+
+            If strData = "" Then
+            Else
+                tbStatus.Text = "Print Jobs found for Printer " & My.Settings.Printer.ToString & vbNewLine
+                Dim deserializedProduct = Newtonsoft.Json.JsonConvert.DeserializeObject(strData)
+                obj = deserializedProduct
+                Dim i As Integer = 0
+                For Each r In obj
+                    With x
+                        tbStatus.AppendText("Printing " + obj(i)("name") + vbNewLine)
+                        foo.prt(obj(i)("sn"), obj(i)("name"), obj(i)("company"), obj(i)("extra1"), obj(i)("extra2"))
+                    End With
+                    i = i + 1
+                Next
+                tbStatus.AppendText("Print Jobs done." & vbNewLine & "Checking for Print Jobs..." & vbNewLine)
+            End If
+
+            reader.Close()
+            postStream.Close()
+            resp.Close()
+
+        Catch ex As Exception
+            tbStatus.AppendText("Server Uncontactable with message: " & ex.Message & vbNewLine)
+            tbStatus.AppendText("Waiting for next cycle..." & vbNewLine)
+
+        End Try
+
+
+        Return True
+    End Function
+
+    Private Sub timerMain_Tick(sender As System.Object, e As System.EventArgs) Handles timerMain.Tick
+        tbStatus.Text = "Looking for Print Jobs at " & Now() & vbNewLine
+        RunMe()
+    End Sub
+
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    End Sub
+
+    Private Sub btnStart_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
+        If Me.timerMain.Enabled = False Then
+            Me.timerMain.Enabled = True
+            btnSettings.Enabled = False
+            btnStart.Text = "Stop Printing"
+            tbStatus.Text = "Application Started..." & vbNewLine & "Checking for Print Jobs..."
+            tbStatus.SelectionStart = tbStatus.Text.Length
+        Else
+            Me.timerMain.Enabled = False
+            btnSettings.Enabled = True
+            btnStart.Text = "Start Printing"
+            tbStatus.AppendText(vbNewLine & "Application Stopped." & vbNewLine)
+        End If
+    End Sub
+
+    Private Sub btnSettings_Click(sender As System.Object, e As System.EventArgs) Handles btnSettings.Click
+        frmSettings.ShowDialog()
+    End Sub
+End Class
