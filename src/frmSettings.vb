@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Edits My.Settings through the form's controls. Lengths and offsets are stored multiplied by 39.3
-''' and shown divided by it to one decimal; printer, font sizes and list choices pass through
-''' unscaled.
+''' and shown divided by it to two decimals, which an unedited save writes back unchanged;
+''' printer, font sizes and list choices pass through unscaled.
 ''' </summary>
 Public Class frmSettings
 
@@ -12,40 +12,40 @@ Public Class frmSettings
     Private Sub frmSettings_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         tbPrinter.Text = My.Settings.Printer
-        ' Rounding to one decimal can shift a value on an unedited save: 300 shows as 7.6 and
-        ' saves back as CInt(7.6 * 39.3) = 299.
-        tbBadgeWidth.Text = Format(My.Settings.BadgeWidth / 39.3, "0.0")
-        tbBadgeHeight.Text = Format(My.Settings.BadgeHeight / 39.3, "0.0")
+        ' Two decimals round-trip every stored whole number: 300 shows as 7.63 and saves back as
+        ' CInt(7.63 * 39.3) = 300.
+        tbBadgeWidth.Text = Format(My.Settings.BadgeWidth / 39.3, "0.00")
+        tbBadgeHeight.Text = Format(My.Settings.BadgeHeight / 39.3, "0.00")
 
         tbNameFontSize.Text = My.Settings.NameFontSize
         cbNameFontBold.SelectedItem = My.Settings.NameBold
         cbNameFontAlignment.SelectedItem = My.Settings.NameAlignment
-        tbNameOffsetLeft.Text = Format(My.Settings.NameOffsetLeft / 39.3, "0.0")
-        tbNameOffsetTop.Text = Format(My.Settings.NameOffsetTop / 39.3, "0.0")
+        tbNameOffsetLeft.Text = Format(My.Settings.NameOffsetLeft / 39.3, "0.00")
+        tbNameOffsetTop.Text = Format(My.Settings.NameOffsetTop / 39.3, "0.00")
 
         tbCompanyFontSize.Text = My.Settings.CompanyFontSize
         cbCompanyFontBold.SelectedItem = My.Settings.CompanyBold
         cbCompanyFontAlignment.SelectedItem = My.Settings.CompanyAlignment
-        tbCompanyOffsetLeft.Text = Format(My.Settings.CompanyOffsetLeft / 39.3, "0.0")
-        tbCompanyOffsetTop.Text = Format(My.Settings.CompanyOffsetTop / 39.3, "0.0")
+        tbCompanyOffsetLeft.Text = Format(My.Settings.CompanyOffsetLeft / 39.3, "0.00")
+        tbCompanyOffsetTop.Text = Format(My.Settings.CompanyOffsetTop / 39.3, "0.00")
 
         tbSNFontSize.Text = My.Settings.SNFontSize
         cbSNFontBold.SelectedItem = My.Settings.SNBold
         cbSNFontAlignment.SelectedItem = My.Settings.SNAlignment
-        tbSNOffsetLeft.Text = Format(My.Settings.SNOffsetLeft / 39.3, "0.0")
-        tbSNOffsetTop.Text = Format(My.Settings.SNOffsetTop / 39.3, "0.0")
+        tbSNOffsetLeft.Text = Format(My.Settings.SNOffsetLeft / 39.3, "0.00")
+        tbSNOffsetTop.Text = Format(My.Settings.SNOffsetTop / 39.3, "0.00")
 
         cbBCEnabled.SelectedItem = My.Settings.BCEnabled
         tbBCFontSize.Text = My.Settings.BCFontSize
         cbBCFontAlignment.SelectedItem = My.Settings.BCAlignment
-        tbBCOffsetLeft.Text = Format(My.Settings.BCOffsetLeft / 39.3, "0.0")
-        tbBCOffsetTop.Text = Format(My.Settings.BCOffsetTop / 39.3, "0.0")
+        tbBCOffsetLeft.Text = Format(My.Settings.BCOffsetLeft / 39.3, "0.00")
+        tbBCOffsetTop.Text = Format(My.Settings.BCOffsetTop / 39.3, "0.00")
 
         tbEx1FontSize.Text = My.Settings.Ex1FontSize
         cbEx1FontBold.SelectedItem = My.Settings.Ex1Bold
         cbEx1FontAlignment.SelectedItem = My.Settings.Ex1Alignment
-        tbEx1OffsetLeft.Text = Format(My.Settings.Ex1OffsetLeft / 39.3, "0.0")
-        tbEx1OffsetTop.Text = Format(My.Settings.Ex1OffsetTop / 39.3, "0.0")
+        tbEx1OffsetLeft.Text = Format(My.Settings.Ex1OffsetLeft / 39.3, "0.00")
+        tbEx1OffsetTop.Text = Format(My.Settings.Ex1OffsetTop / 39.3, "0.00")
 
     End Sub
 
@@ -100,7 +100,7 @@ Public Class frmSettings
 
     ''' <summary>
     ''' These values are in stored units, not the units shown on the form: BadgeWidth 421 appears as
-    ''' 10.7. They are saved and the form closes without refreshing its controls.
+    ''' 10.71. They are saved and the form closes without refreshing its controls.
     ''' </summary>
     Private Sub btnReset_Click(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
         My.Settings.Printer = 1
