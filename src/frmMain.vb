@@ -49,7 +49,7 @@ Public Class frmMain
                 Dim i As Integer = 0
                 For Each r In obj
                     With x
-                        tbStatus.AppendText("Printing " + obj(i)("name") + vbNewLine)
+                        tbStatus.AppendText("Printing " & obj(i)("name") & vbNewLine)
                         foo.prt(obj(i)("sn"), obj(i)("name"), obj(i)("company"), obj(i)("extra1"), obj(i)("extra2"))
                     End With
                     i = i + 1
@@ -77,6 +77,7 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        printer = New System.Drawing.Printing.PrinterSettings().PrinterName
     End Sub
 
     Private Sub btnStart_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
