@@ -54,8 +54,8 @@ Public Class PrintingTests
     Public Sub PrintedBadgeHoldsTheJob()
         With WindowsApplication1.My.MySettings.Default
             .Reset()
-            .NameAlignment = "Left" : .NameOffsetTop = 20
-            .CompanyAlignment = "Left" : .CompanyOffsetTop = 60
+            .NameAlignment = "Left" : .NameOffsetTop = 20 : .NameFontSize = 10
+            .CompanyAlignment = "Left" : .CompanyOffsetTop = 60 : .CompanyFontSize = 10
             .SNOffsetTop = 100
         End With
         WindowsApplication1.My.MyProject.Forms.frmMain.Show()
