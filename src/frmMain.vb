@@ -9,9 +9,9 @@ Public Class frmMain
     Public copies As Integer
 
     Private Function RunMe() As Boolean
-        Dim req As System.Net.WebRequest = System.Net.WebRequest.Create("http://www.printjobs.example/PRINT/print.php?user_name=YOUR_USER_NAME&user_password=YOUR_PASSWORD&printer=" & My.Settings.Printer)
+        Dim req As System.Net.WebRequest = System.Net.WebRequest.Create("http://www.printjobs.example/PRINT/print.php?printer=" & Uri.EscapeDataString(My.Settings.Printer))
         req.Method = "POST"
-        Dim postData As String = "user_name=YOUR_USER_NAME&password=YOUR_PASSWORD"
+        Dim postData As String = "user_name=YOUR_USER_NAME&user_password=YOUR_PASSWORD&password=YOUR_PASSWORD"
 
         ' Create a byte array of the data we want to send
         Dim byteData As Byte() = UTF8Encoding.UTF8.GetBytes(postData)
@@ -21,6 +21,7 @@ Public Class frmMain
         req.ContentLength = byteData.Length
 
         ' Stick it in the stream
+        Dim resp As WebResponse = Nothing
         Try
             ' Add the data to the request stream
             Dim postStream As Stream = req.GetRequestStream()
@@ -28,7 +29,7 @@ Public Class frmMain
             postStream.Close()
 
             ' Makes call to internet
-            Dim resp As WebResponse = req.GetResponse()
+            resp = req.GetResponse()
             Console.WriteLine((CType(resp, HttpWebResponse)).StatusDescription)
             postStream = resp.GetResponseStream()
 
@@ -65,6 +66,8 @@ Public Class frmMain
             tbStatus.AppendText("Server Uncontactable with message: " & ex.Message & vbNewLine)
             tbStatus.AppendText("Waiting for next cycle..." & vbNewLine)
 
+        Finally
+            If resp IsNot Nothing Then resp.Close()
         End Try
 
 

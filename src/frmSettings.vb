@@ -57,9 +57,17 @@ Public Class frmSettings
     End Sub
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
+        ' Nothing is changed, in memory or in the file, until every size and offset is a number.
+        For Each tb As TextBox In {tbBadgeWidth, tbBadgeHeight, tbNameFontSize, tbNameOffsetLeft, tbNameOffsetTop,
+                                   tbCompanyFontSize, tbCompanyOffsetLeft, tbCompanyOffsetTop, tbSNFontSize, tbSNOffsetLeft, tbSNOffsetTop,
+                                   tbBCFontSize, tbBCOffsetLeft, tbBCOffsetTop, tbEx1FontSize, tbEx1OffsetLeft, tbEx1OffsetTop}
+            If Not IsNumeric(tb.Text) Then
+                MsgBox("Please enter a number.", MsgBoxStyle.Exclamation)
+                tb.Focus()
+                Exit Sub
+            End If
+        Next
         My.Settings.Printer = tbPrinter.Text
-        ' Text that is not a number throws here, before My.Settings.Save, so the saved file keeps
-        ' its old values.
         My.Settings.BadgeWidth = CInt(tbBadgeWidth.Text * 39.3)
         My.Settings.BadgeHeight = CInt(tbBadgeHeight.Text * 39.3)
 

@@ -89,6 +89,7 @@ Public Class myPrinter
         actualwidth = args.Graphics.MeasureString(name, NameFont)
         While actualwidth.Width > My.Settings.BadgeWidth
 
+            NameFont.Dispose()
             fontsize = fontsize - 1
             If My.Settings.NameBold = "Yes" Then
                 NameFont = New System.Drawing.Font("Arial", fontsize, FontStyle.Bold)
@@ -138,6 +139,7 @@ Public Class myPrinter
 
         While actualwidth.Width > My.Settings.BadgeWidth
 
+            CompanyFont.Dispose()
             companyFontsize = companyFontsize - 1
             If My.Settings.CompanyBold = "Yes" Then
                 CompanyFont = New System.Drawing.Font("Arial", companyFontsize, FontStyle.Bold)

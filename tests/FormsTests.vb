@@ -98,14 +98,26 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub PrinterSettingsSaveThrowsOnALengthThatIsNotANumber()
+    Public Sub PrinterSettingsSaveRefusesALengthThatIsNotANumber()
         Settings.Reload()
         Dim before = Stored()
         Dim f As New frmSettings
         f.Show()
         f.tbPrinter.Text = "8"
         f.tbNameOffsetTop.Text = "wide"
-        Assert.Throws(Of InvalidCastException)(Sub() f.btnSave.PerformClick())
+        Dim shown As Boolean = False
+        Dim answer As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler answer.Tick, Sub()
+                                    answer.Stop()
+                                    Dim box = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Last()
+                                    shown = box IsNot f
+                                    box.Close()
+                                End Sub
+        answer.Start()
+        f.btnSave.PerformClick()
+        Assert.True(shown)
+        Assert.True(f.Visible)
+        Assert.Equal(before, Stored())
         f.Close()
         Settings.Reload()
         Assert.Equal(before, Stored())

@@ -39,6 +39,23 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
+    Public Sub PollSendsTheAccountInTheBodyOnly()
+        Dim listener As New HttpListener
+        listener.Prefixes.Add("http://*:8766/")
+        listener.Start()
+        Dim asked As String = Nothing
+        listener.BeginGetContext(Sub(result)
+                                     Dim context = listener.EndGetContext(result)
+                                     asked = context.Request.RawUrl
+                                     context.Response.Close()
+                                 End Sub, Nothing)
+        WindowsApplication1.My.MySettings.Default.Printer = "1"
+        Poll("http://127.0.0.1:8766")
+        listener.Stop()
+        Assert.EndsWith("print.php?printer=1", asked)
+    End Sub
+
+    <Fact>
     Public Sub PollWithAnEmptyAnswerPrintsNothing()
         WindowsApplication1.My.MySettings.Default.Printer = "1"
         File.WriteAllText(Queue, "[{""printer"":2,""sn"":""21"",""name"":""Alan Turing"",""company"":""B"",""extra1"":"""",""extra2"":""""}]")
@@ -52,8 +69,10 @@ Public Class PrintingTests
 
     <Fact>
     Public Sub PrintedBadgeHoldsTheJob()
+        Dim defaults As New frmSettings
+        defaults.Show()
+        defaults.btnReset.PerformClick()
         With WindowsApplication1.My.MySettings.Default
-            .Reset()
             .NameAlignment = "Left" : .NameOffsetTop = 20 : .NameFontSize = 10
             .CompanyAlignment = "Left" : .CompanyOffsetTop = 60 : .CompanyFontSize = 10
             .SNOffsetTop = 100
