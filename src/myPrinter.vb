@@ -11,32 +11,27 @@ Public Class myPrinter
     Friend extra1 As String
     Friend extra2 As String
 
-    Public Sub prt(text1 As String, text2 As String, text3 As String, text4 As String, text5 As String)
+    Public Sub prt(sn As String, name As String, company As String, extra1 As String, extra2 As String)
 
-        sn = text1
-        name = text2
-        company = text3
-        extra1 = text4
-        extra2 = text5
+        Me.sn = sn
+        Me.name = name
+        Me.company = company
+        Me.extra1 = extra1
+        Me.extra2 = extra2
 
 
         Dim myDoc As New System.Drawing.Printing.PrintDocument
         myDoc.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Custom", My.Settings.BadgeWidth, My.Settings.BadgeHeight)
         Using myDoc
             myDoc.PrinterSettings.PrinterName = frmMain.printer
-            AddHandler myDoc.PrintPage, AddressOf PrintPageHandler3
+            AddHandler myDoc.PrintPage, AddressOf PrintPageHandler
             myDoc.Print()
-            RemoveHandler myDoc.PrintPage, AddressOf PrintPageHandler3
+            RemoveHandler myDoc.PrintPage, AddressOf PrintPageHandler
         End Using
 
     End Sub
 
-    Private Sub PrintPageHandler3(ByVal sender As System.Object, ByVal args As System.Drawing.Printing.PrintPageEventArgs)
-
-        '--The right-allignment option
-        Dim rightAlign As New System.Drawing.StringFormat
-        rightAlign.Alignment = System.Drawing.StringAlignment.Far
-
+    Private Sub PrintPageHandler(ByVal sender As System.Object, ByVal args As System.Drawing.Printing.PrintPageEventArgs)
 
         'SN Settings------------------------------------------------------------------
 
@@ -55,13 +50,6 @@ Public Class myPrinter
         Dim NamefontStyle As FontStyle
         Dim NameRectangle As System.Drawing.Rectangle
         Dim nameStringFormat As StringFormat
-
-
-        Dim centerAlign As New System.Drawing.StringFormat
-        centerAlign.Alignment = System.Drawing.StringAlignment.Center
-
-        Dim leftAlign As New System.Drawing.StringFormat
-        leftAlign.Alignment = System.Drawing.StringAlignment.Near
 
         'Company Settings--------------------------------------------------------------------
 
@@ -85,7 +73,6 @@ Public Class myPrinter
         End If
 
 
-        actualwidth = New SizeF
         actualwidth = args.Graphics.MeasureString(name, NameFont)
         While actualwidth.Width > My.Settings.BadgeWidth
 
