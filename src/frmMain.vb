@@ -37,22 +37,18 @@ Public Class frmMain
 
             Dim strData As String = reader.ReadToEnd()
 
-            Dim obj As Object
+            Dim jobs As Object
 
-            Dim foo As New myPrinter
-            Dim x As New System.Windows.Forms.PrintDialog
+            Dim badgePrinter As New myPrinter
 
             If strData = "" Then
             Else
                 tbStatus.Text = "Print Jobs found for Printer " & My.Settings.Printer.ToString & vbNewLine
-                Dim deserializedProduct = Newtonsoft.Json.JsonConvert.DeserializeObject(strData)
-                obj = deserializedProduct
+                jobs = Newtonsoft.Json.JsonConvert.DeserializeObject(strData)
                 Dim i As Integer = 0
-                For Each r In obj
-                    With x
-                        tbStatus.AppendText("Printing " & obj(i)("name") & vbNewLine)
-                        foo.prt(obj(i)("sn"), obj(i)("name"), obj(i)("company"), obj(i)("extra1"), obj(i)("extra2"))
-                    End With
+                For Each r In jobs
+                    tbStatus.AppendText("Printing " & jobs(i)("name") & vbNewLine)
+                    badgePrinter.prt(jobs(i)("sn"), jobs(i)("name"), jobs(i)("company"), jobs(i)("extra1"), jobs(i)("extra2"))
                     i = i + 1
                 Next
                 tbStatus.AppendText("Print Jobs done." & vbNewLine & "Checking for Print Jobs..." & vbNewLine)
