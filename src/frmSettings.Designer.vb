@@ -30,7 +30,7 @@ Partial Class frmSettings
         Me.lbBadgeWidth = New System.Windows.Forms.Label()
         Me.tbPrinter = New System.Windows.Forms.TextBox()
         Me.lbPrinter = New System.Windows.Forms.Label()
-        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.gbName = New System.Windows.Forms.GroupBox()
         Me.tbNameOffsetTop = New System.Windows.Forms.TextBox()
         Me.lbNameOffsetTop = New System.Windows.Forms.Label()
         Me.tbNameOffsetLeft = New System.Windows.Forms.TextBox()
@@ -41,7 +41,7 @@ Partial Class frmSettings
         Me.lbNameAlignment = New System.Windows.Forms.Label()
         Me.lbNameBold = New System.Windows.Forms.Label()
         Me.lbNameFontSize = New System.Windows.Forms.Label()
-        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.gbCompany = New System.Windows.Forms.GroupBox()
         Me.tbCompanyOffsetTop = New System.Windows.Forms.TextBox()
         Me.lbCompanyOffsetTop = New System.Windows.Forms.Label()
         Me.tbCompanyOffsetLeft = New System.Windows.Forms.TextBox()
@@ -52,9 +52,9 @@ Partial Class frmSettings
         Me.lbCompanyFontAlignment = New System.Windows.Forms.Label()
         Me.lbCompanyFontBold = New System.Windows.Forms.Label()
         Me.lbCompanyFontSize = New System.Windows.Forms.Label()
-        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.gbSN = New System.Windows.Forms.GroupBox()
         Me.tbSNOffsetTop = New System.Windows.Forms.TextBox()
-        Me.lbOffsetTop = New System.Windows.Forms.Label()
+        Me.lbSNOffsetTop = New System.Windows.Forms.Label()
         Me.tbSNOffsetLeft = New System.Windows.Forms.TextBox()
         Me.lbSNOffsetLeft = New System.Windows.Forms.Label()
         Me.cbSNFontAlignment = New System.Windows.Forms.ComboBox()
@@ -65,7 +65,7 @@ Partial Class frmSettings
         Me.lbSNFontSize = New System.Windows.Forms.Label()
         Me.btnSave = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.gbBC = New System.Windows.Forms.GroupBox()
         Me.tbBCOffsetTop = New System.Windows.Forms.TextBox()
         Me.lbBCOffsetTop = New System.Windows.Forms.Label()
         Me.tbBCOffsetLeft = New System.Windows.Forms.TextBox()
@@ -73,27 +73,27 @@ Partial Class frmSettings
         Me.cbBCFontAlignment = New System.Windows.Forms.ComboBox()
         Me.cbBCEnabled = New System.Windows.Forms.ComboBox()
         Me.tbBCFontSize = New System.Windows.Forms.TextBox()
-        Me.lbFontAlignment = New System.Windows.Forms.Label()
+        Me.lbBCFontAlignment = New System.Windows.Forms.Label()
         Me.lbBCEnabled = New System.Windows.Forms.Label()
         Me.lbBCFontSize = New System.Windows.Forms.Label()
         Me.btnReset = New System.Windows.Forms.Button()
-        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.gbEx1 = New System.Windows.Forms.GroupBox()
         Me.tbEx1OffsetTop = New System.Windows.Forms.TextBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lbEx1OffsetTop = New System.Windows.Forms.Label()
         Me.tbEx1OffsetLeft = New System.Windows.Forms.TextBox()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lbEx1OffsetLeft = New System.Windows.Forms.Label()
         Me.cbEx1FontAlignment = New System.Windows.Forms.ComboBox()
         Me.cbEx1FontBold = New System.Windows.Forms.ComboBox()
         Me.tbEx1FontSize = New System.Windows.Forms.TextBox()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.Label5 = New System.Windows.Forms.Label()
+        Me.lbEx1FontAlignment = New System.Windows.Forms.Label()
+        Me.lbEx1FontBold = New System.Windows.Forms.Label()
+        Me.lbEx1FontSize = New System.Windows.Forms.Label()
         Me.gbPrinterBadge.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
-        Me.GroupBox3.SuspendLayout()
-        Me.GroupBox4.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
-        Me.GroupBox5.SuspendLayout()
+        Me.gbName.SuspendLayout()
+        Me.gbCompany.SuspendLayout()
+        Me.gbSN.SuspendLayout()
+        Me.gbBC.SuspendLayout()
+        Me.gbEx1.SuspendLayout()
         Me.SuspendLayout()
         '
         'gbPrinterBadge
@@ -159,24 +159,24 @@ Partial Class frmSettings
         Me.lbPrinter.TabIndex = 0
         Me.lbPrinter.Text = "You are printing to Printer : "
         '
-        'GroupBox2
+        'gbName
         '
-        Me.GroupBox2.Controls.Add(Me.tbNameOffsetTop)
-        Me.GroupBox2.Controls.Add(Me.lbNameOffsetTop)
-        Me.GroupBox2.Controls.Add(Me.tbNameOffsetLeft)
-        Me.GroupBox2.Controls.Add(Me.lbNameOffsetLeft)
-        Me.GroupBox2.Controls.Add(Me.cbNameFontAlignment)
-        Me.GroupBox2.Controls.Add(Me.cbNameFontBold)
-        Me.GroupBox2.Controls.Add(Me.tbNameFontSize)
-        Me.GroupBox2.Controls.Add(Me.lbNameAlignment)
-        Me.GroupBox2.Controls.Add(Me.lbNameBold)
-        Me.GroupBox2.Controls.Add(Me.lbNameFontSize)
-        Me.GroupBox2.Location = New System.Drawing.Point(14, 170)
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(398, 85)
-        Me.GroupBox2.TabIndex = 1
-        Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "Name"
+        Me.gbName.Controls.Add(Me.tbNameOffsetTop)
+        Me.gbName.Controls.Add(Me.lbNameOffsetTop)
+        Me.gbName.Controls.Add(Me.tbNameOffsetLeft)
+        Me.gbName.Controls.Add(Me.lbNameOffsetLeft)
+        Me.gbName.Controls.Add(Me.cbNameFontAlignment)
+        Me.gbName.Controls.Add(Me.cbNameFontBold)
+        Me.gbName.Controls.Add(Me.tbNameFontSize)
+        Me.gbName.Controls.Add(Me.lbNameAlignment)
+        Me.gbName.Controls.Add(Me.lbNameBold)
+        Me.gbName.Controls.Add(Me.lbNameFontSize)
+        Me.gbName.Location = New System.Drawing.Point(14, 170)
+        Me.gbName.Name = "gbName"
+        Me.gbName.Size = New System.Drawing.Size(398, 85)
+        Me.gbName.TabIndex = 1
+        Me.gbName.TabStop = False
+        Me.gbName.Text = "Name"
         '
         'tbNameOffsetTop
         '
@@ -264,24 +264,24 @@ Partial Class frmSettings
         Me.lbNameFontSize.TabIndex = 0
         Me.lbNameFontSize.Text = "Font Size :"
         '
-        'GroupBox3
+        'gbCompany
         '
-        Me.GroupBox3.Controls.Add(Me.tbCompanyOffsetTop)
-        Me.GroupBox3.Controls.Add(Me.lbCompanyOffsetTop)
-        Me.GroupBox3.Controls.Add(Me.tbCompanyOffsetLeft)
-        Me.GroupBox3.Controls.Add(Me.lbCompanyOffsetLeft)
-        Me.GroupBox3.Controls.Add(Me.cbCompanyFontAlignment)
-        Me.GroupBox3.Controls.Add(Me.cbCompanyFontBold)
-        Me.GroupBox3.Controls.Add(Me.tbCompanyFontSize)
-        Me.GroupBox3.Controls.Add(Me.lbCompanyFontAlignment)
-        Me.GroupBox3.Controls.Add(Me.lbCompanyFontBold)
-        Me.GroupBox3.Controls.Add(Me.lbCompanyFontSize)
-        Me.GroupBox3.Location = New System.Drawing.Point(14, 259)
-        Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(398, 87)
-        Me.GroupBox3.TabIndex = 2
-        Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "Company Name"
+        Me.gbCompany.Controls.Add(Me.tbCompanyOffsetTop)
+        Me.gbCompany.Controls.Add(Me.lbCompanyOffsetTop)
+        Me.gbCompany.Controls.Add(Me.tbCompanyOffsetLeft)
+        Me.gbCompany.Controls.Add(Me.lbCompanyOffsetLeft)
+        Me.gbCompany.Controls.Add(Me.cbCompanyFontAlignment)
+        Me.gbCompany.Controls.Add(Me.cbCompanyFontBold)
+        Me.gbCompany.Controls.Add(Me.tbCompanyFontSize)
+        Me.gbCompany.Controls.Add(Me.lbCompanyFontAlignment)
+        Me.gbCompany.Controls.Add(Me.lbCompanyFontBold)
+        Me.gbCompany.Controls.Add(Me.lbCompanyFontSize)
+        Me.gbCompany.Location = New System.Drawing.Point(14, 259)
+        Me.gbCompany.Name = "gbCompany"
+        Me.gbCompany.Size = New System.Drawing.Size(398, 87)
+        Me.gbCompany.TabIndex = 2
+        Me.gbCompany.TabStop = False
+        Me.gbCompany.Text = "Company Name"
         '
         'tbCompanyOffsetTop
         '
@@ -369,24 +369,24 @@ Partial Class frmSettings
         Me.lbCompanyFontSize.TabIndex = 11
         Me.lbCompanyFontSize.Text = "Font Size :"
         '
-        'GroupBox4
+        'gbSN
         '
-        Me.GroupBox4.Controls.Add(Me.tbSNOffsetTop)
-        Me.GroupBox4.Controls.Add(Me.lbOffsetTop)
-        Me.GroupBox4.Controls.Add(Me.tbSNOffsetLeft)
-        Me.GroupBox4.Controls.Add(Me.lbSNOffsetLeft)
-        Me.GroupBox4.Controls.Add(Me.cbSNFontAlignment)
-        Me.GroupBox4.Controls.Add(Me.cbSNFontBold)
-        Me.GroupBox4.Controls.Add(Me.tbSNFontSize)
-        Me.GroupBox4.Controls.Add(Me.lbSNFontAlignment)
-        Me.GroupBox4.Controls.Add(Me.lbSNFontBold)
-        Me.GroupBox4.Controls.Add(Me.lbSNFontSize)
-        Me.GroupBox4.Location = New System.Drawing.Point(14, 90)
-        Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(398, 75)
-        Me.GroupBox4.TabIndex = 3
-        Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "Delegate Number"
+        Me.gbSN.Controls.Add(Me.tbSNOffsetTop)
+        Me.gbSN.Controls.Add(Me.lbSNOffsetTop)
+        Me.gbSN.Controls.Add(Me.tbSNOffsetLeft)
+        Me.gbSN.Controls.Add(Me.lbSNOffsetLeft)
+        Me.gbSN.Controls.Add(Me.cbSNFontAlignment)
+        Me.gbSN.Controls.Add(Me.cbSNFontBold)
+        Me.gbSN.Controls.Add(Me.tbSNFontSize)
+        Me.gbSN.Controls.Add(Me.lbSNFontAlignment)
+        Me.gbSN.Controls.Add(Me.lbSNFontBold)
+        Me.gbSN.Controls.Add(Me.lbSNFontSize)
+        Me.gbSN.Location = New System.Drawing.Point(14, 90)
+        Me.gbSN.Name = "gbSN"
+        Me.gbSN.Size = New System.Drawing.Size(398, 75)
+        Me.gbSN.TabIndex = 3
+        Me.gbSN.TabStop = False
+        Me.gbSN.Text = "Delegate Number"
         '
         'tbSNOffsetTop
         '
@@ -395,14 +395,14 @@ Partial Class frmSettings
         Me.tbSNOffsetTop.Size = New System.Drawing.Size(33, 20)
         Me.tbSNOffsetTop.TabIndex = 30
         '
-        'lbOffsetTop
+        'lbSNOffsetTop
         '
-        Me.lbOffsetTop.AutoSize = True
-        Me.lbOffsetTop.Location = New System.Drawing.Point(163, 51)
-        Me.lbOffsetTop.Name = "lbOffsetTop"
-        Me.lbOffsetTop.Size = New System.Drawing.Size(104, 13)
-        Me.lbOffsetTop.TabIndex = 29
-        Me.lbOffsetTop.Text = "Offset from the Top :"
+        Me.lbSNOffsetTop.AutoSize = True
+        Me.lbSNOffsetTop.Location = New System.Drawing.Point(163, 51)
+        Me.lbSNOffsetTop.Name = "lbSNOffsetTop"
+        Me.lbSNOffsetTop.Size = New System.Drawing.Size(104, 13)
+        Me.lbSNOffsetTop.TabIndex = 29
+        Me.lbSNOffsetTop.Text = "Offset from the Top :"
         '
         'tbSNOffsetLeft
         '
@@ -492,24 +492,24 @@ Partial Class frmSettings
         Me.btnCancel.Text = "Cancel"
         Me.btnCancel.UseVisualStyleBackColor = True
         '
-        'GroupBox1
+        'gbBC
         '
-        Me.GroupBox1.Controls.Add(Me.tbBCOffsetTop)
-        Me.GroupBox1.Controls.Add(Me.lbBCOffsetTop)
-        Me.GroupBox1.Controls.Add(Me.tbBCOffsetLeft)
-        Me.GroupBox1.Controls.Add(Me.lbBCOffsetLeft)
-        Me.GroupBox1.Controls.Add(Me.cbBCFontAlignment)
-        Me.GroupBox1.Controls.Add(Me.cbBCEnabled)
-        Me.GroupBox1.Controls.Add(Me.tbBCFontSize)
-        Me.GroupBox1.Controls.Add(Me.lbFontAlignment)
-        Me.GroupBox1.Controls.Add(Me.lbBCEnabled)
-        Me.GroupBox1.Controls.Add(Me.lbBCFontSize)
-        Me.GroupBox1.Location = New System.Drawing.Point(419, 90)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(398, 75)
-        Me.GroupBox1.TabIndex = 31
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Barcode"
+        Me.gbBC.Controls.Add(Me.tbBCOffsetTop)
+        Me.gbBC.Controls.Add(Me.lbBCOffsetTop)
+        Me.gbBC.Controls.Add(Me.tbBCOffsetLeft)
+        Me.gbBC.Controls.Add(Me.lbBCOffsetLeft)
+        Me.gbBC.Controls.Add(Me.cbBCFontAlignment)
+        Me.gbBC.Controls.Add(Me.cbBCEnabled)
+        Me.gbBC.Controls.Add(Me.tbBCFontSize)
+        Me.gbBC.Controls.Add(Me.lbBCFontAlignment)
+        Me.gbBC.Controls.Add(Me.lbBCEnabled)
+        Me.gbBC.Controls.Add(Me.lbBCFontSize)
+        Me.gbBC.Location = New System.Drawing.Point(419, 90)
+        Me.gbBC.Name = "gbBC"
+        Me.gbBC.Size = New System.Drawing.Size(398, 75)
+        Me.gbBC.TabIndex = 31
+        Me.gbBC.TabStop = False
+        Me.gbBC.Text = "Barcode"
         '
         'tbBCOffsetTop
         '
@@ -570,14 +570,14 @@ Partial Class frmSettings
         Me.tbBCFontSize.Size = New System.Drawing.Size(33, 20)
         Me.tbBCFontSize.TabIndex = 24
         '
-        'lbFontAlignment
+        'lbBCFontAlignment
         '
-        Me.lbFontAlignment.AutoSize = True
-        Me.lbFontAlignment.Location = New System.Drawing.Point(225, 20)
-        Me.lbFontAlignment.Name = "lbFontAlignment"
-        Me.lbFontAlignment.Size = New System.Drawing.Size(83, 13)
-        Me.lbFontAlignment.TabIndex = 23
-        Me.lbFontAlignment.Text = "Font Alignment :"
+        Me.lbBCFontAlignment.AutoSize = True
+        Me.lbBCFontAlignment.Location = New System.Drawing.Point(225, 20)
+        Me.lbBCFontAlignment.Name = "lbBCFontAlignment"
+        Me.lbBCFontAlignment.Size = New System.Drawing.Size(83, 13)
+        Me.lbBCFontAlignment.TabIndex = 23
+        Me.lbBCFontAlignment.Text = "Font Alignment :"
         '
         'lbBCEnabled
         '
@@ -606,24 +606,24 @@ Partial Class frmSettings
         Me.btnReset.Text = "Reset to Default"
         Me.btnReset.UseVisualStyleBackColor = True
         '
-        'GroupBox5
+        'gbEx1
         '
-        Me.GroupBox5.Controls.Add(Me.tbEx1OffsetTop)
-        Me.GroupBox5.Controls.Add(Me.Label1)
-        Me.GroupBox5.Controls.Add(Me.tbEx1OffsetLeft)
-        Me.GroupBox5.Controls.Add(Me.Label2)
-        Me.GroupBox5.Controls.Add(Me.cbEx1FontAlignment)
-        Me.GroupBox5.Controls.Add(Me.cbEx1FontBold)
-        Me.GroupBox5.Controls.Add(Me.tbEx1FontSize)
-        Me.GroupBox5.Controls.Add(Me.Label3)
-        Me.GroupBox5.Controls.Add(Me.Label4)
-        Me.GroupBox5.Controls.Add(Me.Label5)
-        Me.GroupBox5.Location = New System.Drawing.Point(419, 170)
-        Me.GroupBox5.Name = "GroupBox5"
-        Me.GroupBox5.Size = New System.Drawing.Size(398, 87)
-        Me.GroupBox5.TabIndex = 33
-        Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "Extra Field"
+        Me.gbEx1.Controls.Add(Me.tbEx1OffsetTop)
+        Me.gbEx1.Controls.Add(Me.lbEx1OffsetTop)
+        Me.gbEx1.Controls.Add(Me.tbEx1OffsetLeft)
+        Me.gbEx1.Controls.Add(Me.lbEx1OffsetLeft)
+        Me.gbEx1.Controls.Add(Me.cbEx1FontAlignment)
+        Me.gbEx1.Controls.Add(Me.cbEx1FontBold)
+        Me.gbEx1.Controls.Add(Me.tbEx1FontSize)
+        Me.gbEx1.Controls.Add(Me.lbEx1FontAlignment)
+        Me.gbEx1.Controls.Add(Me.lbEx1FontBold)
+        Me.gbEx1.Controls.Add(Me.lbEx1FontSize)
+        Me.gbEx1.Location = New System.Drawing.Point(419, 170)
+        Me.gbEx1.Name = "gbEx1"
+        Me.gbEx1.Size = New System.Drawing.Size(398, 87)
+        Me.gbEx1.TabIndex = 33
+        Me.gbEx1.TabStop = False
+        Me.gbEx1.Text = "Extra Field"
         '
         'tbEx1OffsetTop
         '
@@ -632,14 +632,14 @@ Partial Class frmSettings
         Me.tbEx1OffsetTop.Size = New System.Drawing.Size(33, 20)
         Me.tbEx1OffsetTop.TabIndex = 20
         '
-        'Label1
+        'lbEx1OffsetTop
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(163, 60)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(104, 13)
-        Me.Label1.TabIndex = 19
-        Me.Label1.Text = "Offset from the Top :"
+        Me.lbEx1OffsetTop.AutoSize = True
+        Me.lbEx1OffsetTop.Location = New System.Drawing.Point(163, 60)
+        Me.lbEx1OffsetTop.Name = "lbEx1OffsetTop"
+        Me.lbEx1OffsetTop.Size = New System.Drawing.Size(104, 13)
+        Me.lbEx1OffsetTop.TabIndex = 19
+        Me.lbEx1OffsetTop.Text = "Offset from the Top :"
         '
         'tbEx1OffsetLeft
         '
@@ -648,14 +648,14 @@ Partial Class frmSettings
         Me.tbEx1OffsetLeft.Size = New System.Drawing.Size(33, 20)
         Me.tbEx1OffsetLeft.TabIndex = 18
         '
-        'Label2
+        'lbEx1OffsetLeft
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 60)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(106, 13)
-        Me.Label2.TabIndex = 17
-        Me.Label2.Text = "Offset from the Left : "
+        Me.lbEx1OffsetLeft.AutoSize = True
+        Me.lbEx1OffsetLeft.Location = New System.Drawing.Point(12, 60)
+        Me.lbEx1OffsetLeft.Name = "lbEx1OffsetLeft"
+        Me.lbEx1OffsetLeft.Size = New System.Drawing.Size(106, 13)
+        Me.lbEx1OffsetLeft.TabIndex = 17
+        Me.lbEx1OffsetLeft.Text = "Offset from the Left : "
         '
         'cbEx1FontAlignment
         '
@@ -684,46 +684,46 @@ Partial Class frmSettings
         Me.tbEx1FontSize.Size = New System.Drawing.Size(33, 20)
         Me.tbEx1FontSize.TabIndex = 14
         '
-        'Label3
+        'lbEx1FontAlignment
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(225, 29)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(83, 13)
-        Me.Label3.TabIndex = 13
-        Me.Label3.Text = "Font Alignment :"
+        Me.lbEx1FontAlignment.AutoSize = True
+        Me.lbEx1FontAlignment.Location = New System.Drawing.Point(225, 29)
+        Me.lbEx1FontAlignment.Name = "lbEx1FontAlignment"
+        Me.lbEx1FontAlignment.Size = New System.Drawing.Size(83, 13)
+        Me.lbEx1FontAlignment.TabIndex = 13
+        Me.lbEx1FontAlignment.Text = "Font Alignment :"
         '
-        'Label4
+        'lbEx1FontBold
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(108, 29)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(58, 13)
-        Me.Label4.TabIndex = 12
-        Me.Label4.Text = "Font Bold :"
+        Me.lbEx1FontBold.AutoSize = True
+        Me.lbEx1FontBold.Location = New System.Drawing.Point(108, 29)
+        Me.lbEx1FontBold.Name = "lbEx1FontBold"
+        Me.lbEx1FontBold.Size = New System.Drawing.Size(58, 13)
+        Me.lbEx1FontBold.TabIndex = 12
+        Me.lbEx1FontBold.Text = "Font Bold :"
         '
-        'Label5
+        'lbEx1FontSize
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(12, 30)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(57, 13)
-        Me.Label5.TabIndex = 11
-        Me.Label5.Text = "Font Size :"
+        Me.lbEx1FontSize.AutoSize = True
+        Me.lbEx1FontSize.Location = New System.Drawing.Point(12, 30)
+        Me.lbEx1FontSize.Name = "lbEx1FontSize"
+        Me.lbEx1FontSize.Size = New System.Drawing.Size(57, 13)
+        Me.lbEx1FontSize.TabIndex = 11
+        Me.lbEx1FontSize.Text = "Font Size :"
         '
         'frmSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(828, 392)
-        Me.Controls.Add(Me.GroupBox5)
+        Me.Controls.Add(Me.gbEx1)
         Me.Controls.Add(Me.btnReset)
-        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.gbBC)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnSave)
-        Me.Controls.Add(Me.GroupBox4)
-        Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.gbSN)
+        Me.Controls.Add(Me.gbCompany)
+        Me.Controls.Add(Me.gbName)
         Me.Controls.Add(Me.gbPrinterBadge)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -732,23 +732,23 @@ Partial Class frmSettings
         Me.Text = "Printer Settings"
         Me.gbPrinterBadge.ResumeLayout(False)
         Me.gbPrinterBadge.PerformLayout()
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox2.PerformLayout()
-        Me.GroupBox3.ResumeLayout(False)
-        Me.GroupBox3.PerformLayout()
-        Me.GroupBox4.ResumeLayout(False)
-        Me.GroupBox4.PerformLayout()
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
-        Me.GroupBox5.ResumeLayout(False)
-        Me.GroupBox5.PerformLayout()
+        Me.gbName.ResumeLayout(False)
+        Me.gbName.PerformLayout()
+        Me.gbCompany.ResumeLayout(False)
+        Me.gbCompany.PerformLayout()
+        Me.gbSN.ResumeLayout(False)
+        Me.gbSN.PerformLayout()
+        Me.gbBC.ResumeLayout(False)
+        Me.gbBC.PerformLayout()
+        Me.gbEx1.ResumeLayout(False)
+        Me.gbEx1.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents gbPrinterBadge As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbName As System.Windows.Forms.GroupBox
+    Friend WithEvents gbCompany As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSN As System.Windows.Forms.GroupBox
     Friend WithEvents tbPrinter As System.Windows.Forms.TextBox
     Friend WithEvents lbPrinter As System.Windows.Forms.Label
     Friend WithEvents tbBadgeHeight As System.Windows.Forms.TextBox
@@ -776,7 +776,7 @@ Partial Class frmSettings
     Friend WithEvents lbCompanyFontBold As System.Windows.Forms.Label
     Friend WithEvents lbCompanyFontSize As System.Windows.Forms.Label
     Friend WithEvents tbSNOffsetTop As System.Windows.Forms.TextBox
-    Friend WithEvents lbOffsetTop As System.Windows.Forms.Label
+    Friend WithEvents lbSNOffsetTop As System.Windows.Forms.Label
     Friend WithEvents tbSNOffsetLeft As System.Windows.Forms.TextBox
     Friend WithEvents lbSNOffsetLeft As System.Windows.Forms.Label
     Friend WithEvents cbSNFontAlignment As System.Windows.Forms.ComboBox
@@ -787,7 +787,7 @@ Partial Class frmSettings
     Friend WithEvents lbSNFontSize As System.Windows.Forms.Label
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbBC As System.Windows.Forms.GroupBox
     Friend WithEvents tbBCOffsetTop As System.Windows.Forms.TextBox
     Friend WithEvents lbBCOffsetTop As System.Windows.Forms.Label
     Friend WithEvents tbBCOffsetLeft As System.Windows.Forms.TextBox
@@ -795,19 +795,19 @@ Partial Class frmSettings
     Friend WithEvents cbBCFontAlignment As System.Windows.Forms.ComboBox
     Friend WithEvents cbBCEnabled As System.Windows.Forms.ComboBox
     Friend WithEvents tbBCFontSize As System.Windows.Forms.TextBox
-    Friend WithEvents lbFontAlignment As System.Windows.Forms.Label
+    Friend WithEvents lbBCFontAlignment As System.Windows.Forms.Label
     Friend WithEvents lbBCEnabled As System.Windows.Forms.Label
     Friend WithEvents lbBCFontSize As System.Windows.Forms.Label
     Friend WithEvents btnReset As System.Windows.Forms.Button
-    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbEx1 As System.Windows.Forms.GroupBox
     Friend WithEvents tbEx1OffsetTop As System.Windows.Forms.TextBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbEx1OffsetTop As System.Windows.Forms.Label
     Friend WithEvents tbEx1OffsetLeft As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbEx1OffsetLeft As System.Windows.Forms.Label
     Friend WithEvents cbEx1FontAlignment As System.Windows.Forms.ComboBox
     Friend WithEvents cbEx1FontBold As System.Windows.Forms.ComboBox
     Friend WithEvents tbEx1FontSize As System.Windows.Forms.TextBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lbEx1FontAlignment As System.Windows.Forms.Label
+    Friend WithEvents lbEx1FontBold As System.Windows.Forms.Label
+    Friend WithEvents lbEx1FontSize As System.Windows.Forms.Label
 End Class
