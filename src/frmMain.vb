@@ -43,7 +43,7 @@ Public Class frmMain
 
             If strData = "" Then
             Else
-                tbStatus.Text = "Print Jobs found for Printer " & My.Settings.Printer.ToString & vbNewLine
+                tbStatus.Text = "Print Jobs found for Printer " & My.Settings.Printer & vbNewLine
                 jobs = Newtonsoft.Json.JsonConvert.DeserializeObject(strData)
                 Dim i As Integer = 0
                 For Each r In jobs
